@@ -1,0 +1,87 @@
+''' <summary>
+''' Shows and saves the referral note for visit G.od. The Save or Update caption on Button3 decides
+''' whether a click inserts or edits.
+''' </summary>
+Public Class RefLetter
+    Private G As New glob
+    Private rcount As Integer
+    Private Sub RefLetter_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Me.DT.Fill(Me.DS.RefLetter, G.od)
+
+        OPDID.Text = G.od
+        BindingSource1.Filter = "OPDID= " & G.od
+        rcount = BindingSource1.Count
+
+
+        ' rcount counts rows after the filter, so only rows for this visit decide the mode.
+        If rcount = 0 Then
+            Button3.Text = "Save"
+        Else
+            Button3.Text = "Update"
+            Dim R As DataRow
+            ' Find looks up the primary key, so the key column must hold G.od, as Newenntry writes
+            ' it.
+            R = DS.RefLetter.Rows.Find(G.od)
+            Desc.Text = R.Item(2)
+            DateTimePicker1.Value = R.Item(3)
+            Atime.Text = R.Item(4)
+        End If
+
+    End Sub
+    Private Sub Newenntry()
+
+        Try
+            Dim drow As DataRow
+            drow = Me.DS.RefLetter.NewRow
+            drow.Item(0) = G.od
+            drow.Item(1) = G.od
+            drow.Item(2) = Desc.Text
+            ' Only the date part is stored here. The time goes into column 4 as the picker's text.
+            drow.Item(3) = DateTimePicker1.Value.Date
+            drow.Item(4) = Atime.Text
+            Me.DS.RefLetter.Rows.Add(drow)
+            DT.Update(DS.RefLetter)
+
+        Catch Ex As Exception
+            MsgBox(Ex.Message)
+        End Try
+    End Sub
+    Private Sub Editentry()
+        Try
+            Dim R As DataRow
+            R = DS.RefLetter.Rows.Find(G.od)
+
+            R.Item(2) = Desc.Text
+            R.Item(3) = DateTimePicker1.Value.Date
+
+            R.Item(4) = Atime.Text
+
+
+            DT.Update(DS.RefLetter)
+
+        Catch Ex As Exception
+            MsgBox(Ex.Message)
+        End Try
+    End Sub
+    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
+        Me.Dispose()
+    End Sub
+
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+
+        If Button3.Text = "Save" Then
+            Call Newenntry()
+            MsgBox("Record Successfully saved")
+            Desc.Focus()
+
+            ' Switching the caption makes a second click update this row instead of adding a
+            ' duplicate.
+            Button3.Text = "Update"
+        Else
+            Call Editentry()
+            MsgBox("Record Updated")
+            Me.Dispose()
+
+        End If
+    End Sub
+End Class
