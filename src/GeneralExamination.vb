@@ -202,9 +202,6 @@ Public Class GeneralExamination
         End Try
         filltree()
     End Sub
-    ''' <summary>
-    ''' Remarktxt is not cleared here.
-    ''' </summary>
     Private Sub rts()
         Glasscmb.Text = "With Glassess"
         Resphtxt.Text = String.Empty
@@ -241,6 +238,7 @@ Public Class GeneralExamination
         LNeaVisontxt.Text = String.Empty
         LNeaVisionIItxt.Text = String.Empty
         LPrism.Text = String.Empty
+        Remarktxt.Text = String.Empty
         Button3.Text = "Save"
     End Sub
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
