@@ -12,6 +12,9 @@ Public Class JobTests
         main.Show()
         main.NoTxt.Text = ""
         Assert.Equal({"Please Fill OPD / Admission No. !!!"}, Answering(Ok, Sub() main.GEButton.PerformClick()))
+        main.NoTxt.Text = "ten"
+        Assert.Equal({"Please Fill OPD / Admission No. !!!"}, Answering(Ok, Sub() main.LaserButton.PerformClick()))
+        Assert.Empty(Application.OpenForms.OfType(Of Laser)())
         Assert.Empty(Application.OpenForms.OfType(Of GeneralExamination)())
 
         main.NoTxt.Text = "101"
