@@ -9,8 +9,8 @@ Imports Microsoft.Data.Sqlite
 
 Module Program
     Function Main(args As String()) As Integer
-        If args.Length <> 5 Then
-            Console.Error.WriteLine("usage: SqlServer <schema file> <database file> <port> <login> <password>")
+        If args.Length < 4 Then
+            Console.Error.WriteLine("usage: SqlServer <schema file> <database file> <login> <password> [port, 1433]")
             Return 2
         End If
         Dim database = "Data Source=" & Path.GetFullPath(args(1))
@@ -27,11 +27,12 @@ Module Program
                 End If
             End Using
         End If
-        Dim listener As New TcpListener(IPAddress.Loopback, CInt(args(2)))
+        Dim port = If(args.Length > 4, CInt(args(4)), 1433)
+        Dim listener As New TcpListener(IPAddress.Loopback, port)
         listener.Start()
-        Console.WriteLine("SQL Server stand-in listening on 127.0.0.1:" & args(2))
+        Console.WriteLine("SQL Server stand-in listening on 127.0.0.1:" & port)
         Do
-            Dim session As New TdsSession(listener.AcceptTcpClient(), database, args(3), args(4))
+            Dim session As New TdsSession(listener.AcceptTcpClient(), database, args(2), args(3))
             Call New Thread(AddressOf session.Run) With {.IsBackground = True}.Start()
         Loop
     End Function

@@ -35,7 +35,8 @@ Public Class TdsSession
                     Dim data = ReadMessage(type)
                     If data Is Nothing OrElse Not Answer(type, data) Then Exit Do
                 Loop
-            Catch ex As IOException
+            Catch ex As Exception
+                Console.Error.WriteLine("connection " & Spid & " closed: " & ex.Message)
             Finally
                 Client.Close()
             End Try
