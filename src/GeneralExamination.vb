@@ -43,14 +43,14 @@ Public Class GeneralExamination
         If Button3.Text = "Save" Then
             ' A zero in Pr.A blocks the save before anything is written.
             If Pr.A = 0 Then MsgBox("User Doesnot Allowed") : Exit Sub
-            Newenntry()
+            If Not Newenntry() Then Exit Sub
             MsgBox("Record Successfully saved")
             ' Clears the form and returns the button to Save mode.
             rts()
             Resphtxt.Focus()
         Else
             If Pr.E = 0 Then MsgBox("User Doesnot Allowed") : Exit Sub
-            Editentry()
+            If Not Editentry() Then Exit Sub
             MsgBox("Record Updated")
         End If
     End Sub
@@ -60,6 +60,8 @@ Public Class GeneralExamination
         RN = e.Node.Tag
         ' Rows.Find needs a primary key defined on GExamDB.
         Dim R As DataRow = DS.GExamDB.Rows.Find(RN)
+        ' The picker takes the visit's date first, as its change clears the fields, so Update keeps it.
+        DateTimePicker1.Value = R(2)
         Glasscmb.Text = R(3).ToString()
         Resphtxt.Text = R(4).ToString()
         Recyltxt.Text = R(5).ToString()
@@ -100,7 +102,7 @@ Public Class GeneralExamination
         Label8.Text = GEVisitHistory.SelectedNode.Text
     End Sub
 
-    Private Sub Newenntry()
+    Private Function Newenntry() As Boolean
         Try
             ' Columns 3 to 38 must stay in the same order as in AfterSelect and Editentry, because
             ' all three map the same controls by index. Column 1 is filled from G.od and column 2
@@ -147,14 +149,16 @@ Public Class GeneralExamination
             r(38) = Remarktxt.Text
             DS.GExamDB.Rows.Add(r)
             DT.Update(DS.GExamDB)
+            Newenntry = True
         Catch ex As Exception
             MsgBox(ex.Message)
+            ' A row that was not stored leaves the in-memory table, so the tree shows saved visits only.
+            DS.GExamDB.RejectChanges()
         End Try
-        ' The tree is rebuilt from the in-memory table even when the Update above failed.
         filltree()
-    End Sub
+    End Function
 
-    Private Sub Editentry()
+    Private Function Editentry() As Boolean
         Try
             ' This runs only in Update mode, which is reached through AfterSelect, so RN holds the
             ' key of the selected visit.
@@ -197,11 +201,13 @@ Public Class GeneralExamination
             r(37) = LPrism.Text
             r(38) = Remarktxt.Text
             DT.Update(DS.GExamDB)
+            Editentry = True
         Catch ex As Exception
             MsgBox(ex.Message)
+            DS.GExamDB.RejectChanges()
         End Try
         filltree()
-    End Sub
+    End Function
     Private Sub rts()
         Glasscmb.Text = "With Glassess"
         Resphtxt.Text = String.Empty
@@ -242,6 +248,8 @@ Public Class GeneralExamination
         Button3.Text = "Save"
     End Sub
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        ' Leaving a loaded visit returns the picker from its date to today.
+        If Button3.Text = "Update" Then DateTimePicker1.Value = Now
         Button3.Text = "Save"
         rts()
         Resphtxt.Focus()
@@ -299,6 +307,7 @@ Public Class GeneralExamination
             r.Delete()
             DT.Update(DS.GExamDB)
             filltree()
+            DateTimePicker1.Value = Now
             Button3.Text = "Save"
             rts()
             Resphtxt.Focus()

@@ -85,9 +85,8 @@ Public Class Laser
                 Exit Sub
             End If
 
-            ' Newenntry catches its own exceptions, so the next lines run whether or not the
-            ' insert succeeded.
-            Call Newenntry()
+            ' Newenntry shows its own error and returns False, so a failed insert keeps the fields.
+            If Not Newenntry() Then Exit Sub
 
             MsgBox("Record Successfully saved")
 
@@ -100,7 +99,7 @@ Public Class Laser
             End If
 
             ' Unlike Save, the fields stay filled and the form stays in "Update" mode afterwards.
-            Call Editentry()
+            If Not Editentry() Then Exit Sub
 
             MsgBox("Record Updated")
 
@@ -118,6 +117,8 @@ Public Class Laser
 
         Dim row As DataRow
         row = DS.ALasertrate.Rows.Find(RN)
+        ' The picker takes the entry's date first, as its change clears the fields, so Update keeps it.
+        DateTimePicker1.Value = row.Item(2)
 
         ' Columns 3 to 12 must stay in the same order as in Newenntry and Editentry.
         Eyecmb.Text = row.Item(3)
@@ -140,7 +141,7 @@ Public Class Laser
 
     End Sub
 
-    Private Sub Newenntry()
+    Private Function Newenntry() As Boolean
 
         Try
             Dim row As DataRow = DS.ALasertrate.NewRow
@@ -161,23 +162,24 @@ Public Class Laser
 
             DS.ALasertrate.Rows.Add(row)
             DT.Update(DS.ALasertrate)
+            Newenntry = True
         Catch ex As Exception
             MsgBox(ex.Message)
-
+            ' A row that was not stored leaves the in-memory table, so the tree shows saved entries only.
+            DS.ALasertrate.RejectChanges()
         End Try
 
         filltree()
 
-    End Sub
+    End Function
 
-    Private Sub Editentry()
+    Private Function Editentry() As Boolean
 
 
         Try
             Dim row As DataRow = DS.ALasertrate.Rows.Find(RN)
 
-            ' The stored date is replaced by the picker's date, and AfterSelect does not load the
-            ' row's date into the picker.
+            ' The picker holds the row's date, which AfterSelect loaded.
             row.Item(2) = DateTimePicker1.Value.Date
             row.Item(3) = Eyecmb.Text
             row.Item(4) = visiontxt.Text
@@ -191,19 +193,23 @@ Public Class Laser
             row.Item(12) = Remarktxt.Text
 
             DT.Update(DS.ALasertrate)
+            Editentry = True
         Catch ex As Exception
             MsgBox(ex.Message)
-
+            DS.ALasertrate.RejectChanges()
         End Try
 
         filltree()
 
-    End Sub
+    End Function
 
-    Private Sub rts()
+    Private Sub rts(Optional ByVal KeepDate As Boolean = False)
 
-        DateTimePicker1.Value = Now
-        DateTimePicker1.Value = Now
+        ' A date change keeps the date that was picked.
+        If Not KeepDate Then
+            DateTimePicker1.Value = Now
+            DateTimePicker1.Value = Now
+        End If
         Eyecmb.Text = "Right Eye"
         visiontxt.Text = String.Empty
         sittingtxt.Text = String.Empty
@@ -250,10 +256,10 @@ Public Class Laser
 
     ''' <summary>
     ''' Picking another date clears the fields and returns the form to "Save" mode, so an entry
-    ''' loaded for editing is dropped.
+    ''' loaded for editing is dropped; the picked date stays for the next save.
     ''' </summary>
     Private Sub DateTimePicker1_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles DateTimePicker1.ValueChanged
-        rts()
+        rts(True)
         visiontxt.Focus()
         Label8.Text = DateTimePicker1.Text
 

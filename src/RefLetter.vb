@@ -28,7 +28,7 @@ Public Class RefLetter
         End If
 
     End Sub
-    Private Sub Newenntry()
+    Private Function Newenntry() As Boolean
 
         Try
             Dim drow As DataRow
@@ -41,12 +41,15 @@ Public Class RefLetter
             drow.Item(4) = Atime.Text
             Me.DS.RefLetter.Rows.Add(drow)
             DT.Update(DS.RefLetter)
+            Newenntry = True
 
         Catch Ex As Exception
             MsgBox(Ex.Message)
+            ' The letter that was not stored leaves the table, so another Save can add it.
+            DS.RefLetter.RejectChanges()
         End Try
-    End Sub
-    Private Sub Editentry()
+    End Function
+    Private Function Editentry() As Boolean
         Try
             Dim R As DataRow
             R = DS.RefLetter.Rows.Find(G.od)
@@ -58,11 +61,12 @@ Public Class RefLetter
 
 
             DT.Update(DS.RefLetter)
+            Editentry = True
 
         Catch Ex As Exception
             MsgBox(Ex.Message)
         End Try
-    End Sub
+    End Function
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
         Me.Dispose()
     End Sub
@@ -70,7 +74,7 @@ Public Class RefLetter
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
 
         If Button3.Text = "Save" Then
-            Call Newenntry()
+            If Not Newenntry() Then Exit Sub
             MsgBox("Record Successfully saved")
             Desc.Focus()
 
@@ -78,7 +82,7 @@ Public Class RefLetter
             ' duplicate.
             Button3.Text = "Update"
         Else
-            Call Editentry()
+            If Not Editentry() Then Exit Sub
             MsgBox("Record Updated")
             Me.Dispose()
 

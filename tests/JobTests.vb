@@ -54,8 +54,11 @@ Public Class JobTests
 
         f.GEVisitHistory.SelectedNode = f.GEVisitHistory.Nodes(0)
         Assert.Equal("earlier", f.Remarktxt.Text)
+        f.Resphtxt.Text = "-0.25"
+        Assert.Equal({"Record Updated"}, Answering(Ok, Sub() f.Button3.PerformClick()))
+        Assert.Equal(New Date(2026, 1, 5), Sql("SELECT VDate FROM GExamDB WHERE OPDID = @p0 AND Resph = '-0.25'", 201))
         f.Button2.PerformClick()
-        Assert.Equal({"", "", "Save"}, {f.Resphtxt.Text, f.Remarktxt.Text, f.Button3.Text})
+        Assert.Equal({"", "", "Save", Today.ToString()}, {f.Resphtxt.Text, f.Remarktxt.Text, f.Button3.Text, f.DateTimePicker1.Value.Date.ToString()})
         f.Close()
     End Sub
 
@@ -69,6 +72,7 @@ Public Class JobTests
         Assert.Equal({"301", "30", "Ravi Nair", "Dr. Menon", "B-4", "Diabetic retinopathy", "East"},
                      {f.LAID.Text, f.OPDIDL.Text, f.pn.Text, f.pdoc.Text, f.LBED.Text, f.Dign.Text, f.Lward.Text})
 
+        f.DateTimePicker1.Value = New Date(2026, 3, 4)
         f.visiontxt.Text = "6/9"
         f.Spotsize.Text = "200"
         f.Powertxt.Text = "150"
@@ -85,6 +89,7 @@ Public Class JobTests
         f.Powertxt.Text = "180"
         Assert.Equal({"Record Updated"}, Answering(Ok, Sub() f.Button3.PerformClick()))
         Assert.Equal("180", Sql("SELECT Power FROM ALasertrate WHERE AdmitID = @p0", 301))
+        Assert.Equal(New Date(2026, 3, 4), Sql("SELECT Edate FROM ALasertrate WHERE AdmitID = @p0", 301))
 
         f.Button2.PerformClick()
         Assert.Equal({"", "Save"}, {f.Powertxt.Text, f.Button3.Text})
