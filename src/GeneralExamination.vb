@@ -8,7 +8,7 @@ Public Class GeneralExamination
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
         Me.Close()
     End Sub
-    Private Sub TreeView1_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles GEVisitHistory.LostFocus
+    Private Sub GEVisitHistory_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles GEVisitHistory.LostFocus
         Resphtxt.Focus()
     End Sub
 

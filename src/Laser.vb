@@ -15,16 +15,16 @@ Public Class Laser
         Me.Close()
     End Sub
 
-    Private Sub TreeView1_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles GEVisitHistory.LostFocus
+    Private Sub GEVisitHistory_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles GEVisitHistory.LostFocus
         visiontxt.Focus()
 
     End Sub
 
-    Private Sub GeneralExamination_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub Laser_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         rts()
     End Sub
 
-    Private Sub GeneralExamination_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Laser_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Eyecmb.Text = "Right Eye"
         ' The header labels and history are loaded before the date is set, because setting the
         ' date clears the entry fields.
