@@ -43,20 +43,20 @@ Public Class GeneralExamination
         If Button3.Text = "Save" Then
             ' A zero in Pr.A blocks the save before anything is written.
             If Pr.A = 0 Then MsgBox("User Doesnot Allowed") : Exit Sub
-            If Not Newenntry() Then Exit Sub
+            If Not NewEntry() Then Exit Sub
             MsgBox("Record Successfully saved")
             ' Clears the form and returns the button to Save mode.
             rts()
             Resphtxt.Focus()
         Else
             If Pr.E = 0 Then MsgBox("User Doesnot Allowed") : Exit Sub
-            If Not Editentry() Then Exit Sub
+            If Not EditEntry() Then Exit Sub
             MsgBox("Record Updated")
         End If
     End Sub
     Private Sub GEVisitHistory_AfterSelect(ByVal sender As Object, ByVal e As System.Windows.Forms.TreeViewEventArgs) Handles GEVisitHistory.AfterSelect
         ' The node Tag holds column 0 of the row, which is the key that Rows.Find looks up. RN is
-        ' then reused by Editentry and the delete handler.
+        ' then reused by EditEntry and the delete handler.
         RN = e.Node.Tag
         ' Rows.Find needs a primary key defined on GExamDB.
         Dim R As DataRow = DS.GExamDB.Rows.Find(RN)
@@ -102,9 +102,9 @@ Public Class GeneralExamination
         Label8.Text = GEVisitHistory.SelectedNode.Text
     End Sub
 
-    Private Function Newenntry() As Boolean
+    Private Function NewEntry() As Boolean
         Try
-            ' Columns 3 to 38 must stay in the same order as in AfterSelect and Editentry, because
+            ' Columns 3 to 38 must stay in the same order as in AfterSelect and EditEntry, because
             ' all three map the same controls by index. Column 1 is filled from G.od and column 2
             ' with the visit date.
             Dim r As DataRow = DS.GExamDB.NewRow
@@ -149,7 +149,7 @@ Public Class GeneralExamination
             r(38) = Remarktxt.Text
             DS.GExamDB.Rows.Add(r)
             DT.Update(DS.GExamDB)
-            Newenntry = True
+            NewEntry = True
         Catch ex As Exception
             MsgBox(ex.Message)
             ' A row that was not stored leaves the in-memory table, so the tree shows saved visits only.
@@ -158,7 +158,7 @@ Public Class GeneralExamination
         filltree()
     End Function
 
-    Private Function Editentry() As Boolean
+    Private Function EditEntry() As Boolean
         Try
             ' This runs only in Update mode, which is reached through AfterSelect, so RN holds the
             ' key of the selected visit.
@@ -201,7 +201,7 @@ Public Class GeneralExamination
             r(37) = LPrism.Text
             r(38) = Remarktxt.Text
             DT.Update(DS.GExamDB)
-            Editentry = True
+            EditEntry = True
         Catch ex As Exception
             MsgBox(ex.Message)
             DS.GExamDB.RejectChanges()

@@ -85,8 +85,8 @@ Public Class Laser
                 Exit Sub
             End If
 
-            ' Newenntry shows its own error and returns False, so a failed insert keeps the fields.
-            If Not Newenntry() Then Exit Sub
+            ' NewEntry shows its own error and returns False, so a failed insert keeps the fields.
+            If Not NewEntry() Then Exit Sub
 
             MsgBox("Record Successfully saved")
 
@@ -99,7 +99,7 @@ Public Class Laser
             End If
 
             ' Unlike Save, the fields stay filled and the form stays in "Update" mode afterwards.
-            If Not Editentry() Then Exit Sub
+            If Not EditEntry() Then Exit Sub
 
             MsgBox("Record Updated")
 
@@ -111,7 +111,7 @@ Public Class Laser
 
     Private Sub GEVisitHistory_AfterSelect(ByVal sender As Object, ByVal e As System.Windows.Forms.TreeViewEventArgs) Handles GEVisitHistory.AfterSelect
 
-        ' RN is the key of the chosen entry; Editentry and the delete handler find their row
+        ' RN is the key of the chosen entry; EditEntry and the delete handler find their row
         ' through it.
         RN = e.Node.Tag
 
@@ -120,7 +120,7 @@ Public Class Laser
         ' The picker takes the entry's date first, as its change clears the fields, so Update keeps it.
         DateTimePicker1.Value = row.Item(2)
 
-        ' Columns 3 to 12 must stay in the same order as in Newenntry and Editentry.
+        ' Columns 3 to 12 must stay in the same order as in NewEntry and EditEntry.
         Eyecmb.Text = row.Item(3)
         visiontxt.Text = row.Item(4)
         sittingtxt.Text = row.Item(5)
@@ -141,7 +141,7 @@ Public Class Laser
 
     End Sub
 
-    Private Function Newenntry() As Boolean
+    Private Function NewEntry() As Boolean
 
         Try
             Dim row As DataRow = DS.ALasertrate.NewRow
@@ -162,7 +162,7 @@ Public Class Laser
 
             DS.ALasertrate.Rows.Add(row)
             DT.Update(DS.ALasertrate)
-            Newenntry = True
+            NewEntry = True
         Catch ex As Exception
             MsgBox(ex.Message)
             ' A row that was not stored leaves the in-memory table, so the tree shows saved entries only.
@@ -173,7 +173,7 @@ Public Class Laser
 
     End Function
 
-    Private Function Editentry() As Boolean
+    Private Function EditEntry() As Boolean
 
 
         Try
@@ -193,7 +193,7 @@ Public Class Laser
             row.Item(12) = Remarktxt.Text
 
             DT.Update(DS.ALasertrate)
-            Editentry = True
+            EditEntry = True
         Catch ex As Exception
             MsgBox(ex.Message)
             DS.ALasertrate.RejectChanges()

@@ -19,7 +19,7 @@ Public Class RefLetter
         Else
             Button3.Text = "Update"
             Dim R As DataRow
-            ' Find looks up the primary key, so the key column must hold G.od, as Newenntry writes
+            ' Find looks up the primary key, so the key column must hold G.od, as NewEntry writes
             ' it.
             R = DS.RefLetter.Rows.Find(G.od)
             Desc.Text = R.Item(2)
@@ -28,7 +28,7 @@ Public Class RefLetter
         End If
 
     End Sub
-    Private Function Newenntry() As Boolean
+    Private Function NewEntry() As Boolean
 
         Try
             Dim drow As DataRow
@@ -41,7 +41,7 @@ Public Class RefLetter
             drow.Item(4) = Atime.Text
             Me.DS.RefLetter.Rows.Add(drow)
             DT.Update(DS.RefLetter)
-            Newenntry = True
+            NewEntry = True
 
         Catch Ex As Exception
             MsgBox(Ex.Message)
@@ -49,7 +49,7 @@ Public Class RefLetter
             DS.RefLetter.RejectChanges()
         End Try
     End Function
-    Private Function Editentry() As Boolean
+    Private Function EditEntry() As Boolean
         Try
             Dim R As DataRow
             R = DS.RefLetter.Rows.Find(G.od)
@@ -61,7 +61,7 @@ Public Class RefLetter
 
 
             DT.Update(DS.RefLetter)
-            Editentry = True
+            EditEntry = True
 
         Catch Ex As Exception
             MsgBox(Ex.Message)
@@ -74,7 +74,7 @@ Public Class RefLetter
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
 
         If Button3.Text = "Save" Then
-            If Not Newenntry() Then Exit Sub
+            If Not NewEntry() Then Exit Sub
             MsgBox("Record Successfully saved")
             Desc.Focus()
 
@@ -82,7 +82,7 @@ Public Class RefLetter
             ' duplicate.
             Button3.Text = "Update"
         Else
-            If Not Editentry() Then Exit Sub
+            If Not EditEntry() Then Exit Sub
             MsgBox("Record Updated")
             Me.Dispose()
 
