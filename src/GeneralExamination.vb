@@ -13,7 +13,7 @@ Public Class GeneralExamination
     End Sub
 
     Private Sub GeneralExamination_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
-        rts()
+        ResetForm()
     End Sub
 
     Private Sub GeneralExamination_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -46,7 +46,7 @@ Public Class GeneralExamination
             If Not NewEntry() Then Exit Sub
             MsgBox("Record Successfully saved")
             ' Clears the form and returns the button to Save mode.
-            rts()
+            ResetForm()
             Resphtxt.Focus()
         Else
             If Pr.E = 0 Then MsgBox("User Doesnot Allowed") : Exit Sub
@@ -208,7 +208,7 @@ Public Class GeneralExamination
         End Try
         filltree()
     End Function
-    Private Sub rts()
+    Private Sub ResetForm()
         Glasscmb.Text = "With Glassess"
         Resphtxt.Text = String.Empty
         Recyltxt.Text = String.Empty
@@ -251,7 +251,7 @@ Public Class GeneralExamination
         ' Leaving a loaded visit returns the picker from its date to today.
         If Button3.Text = "Update" Then DateTimePicker1.Value = Now
         Button3.Text = "Save"
-        rts()
+        ResetForm()
         Resphtxt.Focus()
         Label8.Text = DateTimePicker1.Text
     End Sub
@@ -270,7 +270,7 @@ Public Class GeneralExamination
     ''' instead of editing the selected one.
     ''' </summary>
     Private Sub DateTimePicker1_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles DateTimePicker1.ValueChanged
-        rts()
+        ResetForm()
         Resphtxt.Focus()
         Label8.Text = DateTimePicker1.Text
     End Sub
@@ -309,7 +309,7 @@ Public Class GeneralExamination
             filltree()
             DateTimePicker1.Value = Now
             Button3.Text = "Save"
-            rts()
+            ResetForm()
             Resphtxt.Focus()
             Label8.Text = DateTimePicker1.Text
         Else

@@ -21,7 +21,7 @@ Public Class Laser
     End Sub
 
     Private Sub Laser_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
-        rts()
+        ResetForm()
     End Sub
 
     Private Sub Laser_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -90,7 +90,7 @@ Public Class Laser
 
             MsgBox("Record Successfully saved")
 
-            Call rts()
+            Call ResetForm()
             visiontxt.Focus()
         Else
             If Pr.E = 0 Then
@@ -203,7 +203,7 @@ Public Class Laser
 
     End Function
 
-    Private Sub rts(Optional ByVal KeepDate As Boolean = False)
+    Private Sub ResetForm(Optional ByVal KeepDate As Boolean = False)
 
         ' A date change keeps the date that was picked.
         If Not KeepDate Then
@@ -228,7 +228,7 @@ Public Class Laser
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         Button3.Text = "Save"
-        rts()
+        ResetForm()
         visiontxt.Focus()
         Label8.Text = DateTimePicker1.Text
     End Sub
@@ -259,7 +259,7 @@ Public Class Laser
     ''' loaded for editing is dropped; the picked date stays for the next save.
     ''' </summary>
     Private Sub DateTimePicker1_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles DateTimePicker1.ValueChanged
-        rts(True)
+        ResetForm(True)
         visiontxt.Focus()
         Label8.Text = DateTimePicker1.Text
 
@@ -306,7 +306,7 @@ Public Class Laser
             DT.Update(DS.ALasertrate)
             filltree()
             Button3.Text = "Save"
-            rts()
+            ResetForm()
         Else
             Exit Sub
         End If
