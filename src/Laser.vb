@@ -1,8 +1,3 @@
-Imports System.Data.OleDb
-Imports System.Data.Sql
-Imports System.Data.SqlClient
-Imports System.Data.Odbc
-
 Public Class Laser
     Dim RN As Integer
 
@@ -208,7 +203,6 @@ Public Class Laser
         ' A date change keeps the date that was picked.
         If Not KeepDate Then
             DateTimePicker1.Value = Now
-            DateTimePicker1.Value = Now
         End If
         Eyecmb.Text = "Right Eye"
         visiontxt.Text = String.Empty
@@ -284,16 +278,16 @@ Public Class Laser
     End Sub
 
     Private Sub DeleteEntryToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DeleteEntryToolStripMenuItem.Click
-        Dim m As Object
-        Dim msg As Object
+        Dim style As Object
+        Dim response As Object
 
-        m = MsgBoxStyle.Critical + _
+        style = MsgBoxStyle.Critical + _
             MsgBoxStyle.YesNo + _
             MsgBoxStyle.DefaultButton2
-        msg = MsgBox("Delete Record, YES, continue!!", m, "")
+        response = MsgBox("Delete Record, YES, continue!!", style, "")
 
 
-        If msg = MsgBoxResult.Yes Then
+        If response = MsgBoxResult.Yes Then
 
             ' The permission is checked only after the user confirms the delete.
             If Pr.D = 0 Then
