@@ -194,7 +194,6 @@ Public Class CachedACasepapaer
     Public Overridable Function GetCustomizedCacheKey(ByVal request As RequestContext) As String Implements ICachedReport.GetCustomizedCacheKey
         ' Returning Nothing leaves the cache key uncustomized, so every request for this report
         ' maps to the same key.
-        Dim key As String = Nothing
-        Return key
+        Return Nothing
     End Function
 End Class

@@ -31,7 +31,7 @@ Public Class GeneralExamination
         Dim ND As TreeNode
         For Each R As DataRow In DS.GExamDB
             ' Column 2 holds the visit date, shown with the long date pattern "D".
-            ND = New TreeNode(Format(CDate(R(2)), "D"))
+            ND = New TreeNode(Format(R(2), "D"))
             ND.Tag = R(0)
             GEVisitHistory.Nodes.Add(ND)
         Next

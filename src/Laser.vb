@@ -39,7 +39,7 @@ Public Class Laser
         Dim row As DataRow
         For Each row In DS.ALasertrate
             ' Column 2 holds the entry date and column 0 the key kept in Tag for Rows.Find.
-            node = New TreeNode(Format(CDate(row.Item(2)), "D"))
+            node = New TreeNode(Format(row.Item(2), "D"))
             node.Tag = row.Item(0)
             GEVisitHistory.Nodes.Add(node)
         Next row

@@ -4,17 +4,15 @@
 ''' </summary>
 Public Class RefLetter
     Private G As New glob
-    Private rcount As Integer
     Private Sub RefLetter_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.DT.Fill(Me.DS.RefLetter, G.od)
 
         OPDID.Text = G.od
         BindingSource1.Filter = "OPDID= " & G.od
-        rcount = BindingSource1.Count
 
 
-        ' rcount counts rows after the filter, so only rows for this visit decide the mode.
-        If rcount = 0 Then
+        ' The count is taken after the filter, so only rows for this visit decide the mode.
+        If BindingSource1.Count = 0 Then
             Button3.Text = "Save"
         Else
             Button3.Text = "Update"
