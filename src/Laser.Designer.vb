@@ -47,7 +47,7 @@ Partial Class Laser
         Me.Label19 = New System.Windows.Forms.Label
         Me.Label7 = New System.Windows.Forms.Label
         Me.DateTimePicker1 = New System.Windows.Forms.DateTimePicker
-        Me.GEVisitHistory = New System.Windows.Forms.TreeView
+        Me.TreatmentHistory = New System.Windows.Forms.TreeView
         Me.Label12 = New System.Windows.Forms.Label
         Me.PanelBottom = New System.Windows.Forms.Panel
         Me.Label29 = New System.Windows.Forms.Label
@@ -166,7 +166,7 @@ Partial Class Laser
         Me.PanelTop.Controls.Add(Me.Label19)
         Me.PanelTop.Controls.Add(Me.Label7)
         Me.PanelTop.Controls.Add(Me.DateTimePicker1)
-        Me.PanelTop.Controls.Add(Me.GEVisitHistory)
+        Me.PanelTop.Controls.Add(Me.TreatmentHistory)
         Me.PanelTop.Controls.Add(Me.Label12)
         Me.PanelTop.Dock = System.Windows.Forms.DockStyle.Top
         Me.PanelTop.Location = New System.Drawing.Point(0, 0)
@@ -365,17 +365,17 @@ Partial Class Laser
         Me.DateTimePicker1.Size = New System.Drawing.Size(248, 22)
         Me.DateTimePicker1.TabIndex = 0
         '
-        'GEVisitHistory
+        'TreatmentHistory
         '
-        Me.GEVisitHistory.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.GEVisitHistory.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.GEVisitHistory.ImageIndex = 0
-        Me.GEVisitHistory.ImageList = Me.ImageList1
-        Me.GEVisitHistory.Location = New System.Drawing.Point(776, 150)
-        Me.GEVisitHistory.Name = "GEVisitHistory"
-        Me.GEVisitHistory.SelectedImageIndex = 0
-        Me.GEVisitHistory.Size = New System.Drawing.Size(248, 116)
-        Me.GEVisitHistory.TabIndex = 14
+        Me.TreatmentHistory.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.TreatmentHistory.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.TreatmentHistory.ImageIndex = 0
+        Me.TreatmentHistory.ImageList = Me.ImageList1
+        Me.TreatmentHistory.Location = New System.Drawing.Point(776, 150)
+        Me.TreatmentHistory.Name = "TreatmentHistory"
+        Me.TreatmentHistory.SelectedImageIndex = 0
+        Me.TreatmentHistory.Size = New System.Drawing.Size(248, 116)
+        Me.TreatmentHistory.TabIndex = 14
         '
         'Label12
         '
@@ -664,7 +664,7 @@ Partial Class Laser
     Friend WithEvents Label19 As System.Windows.Forms.Label
     Friend WithEvents Label7 As System.Windows.Forms.Label
     Friend WithEvents DateTimePicker1 As System.Windows.Forms.DateTimePicker
-    Friend WithEvents GEVisitHistory As System.Windows.Forms.TreeView
+    Friend WithEvents TreatmentHistory As System.Windows.Forms.TreeView
     Friend WithEvents Label12 As System.Windows.Forms.Label
     Friend WithEvents PanelBottom As System.Windows.Forms.Panel
     Friend WithEvents Button2 As System.Windows.Forms.Button

@@ -10,7 +10,7 @@ Public Class Laser
         Me.Close()
     End Sub
 
-    Private Sub GEVisitHistory_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles GEVisitHistory.LostFocus
+    Private Sub GEVisitHistory_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TreatmentHistory.LostFocus
         visiontxt.Focus()
 
     End Sub
@@ -34,14 +34,14 @@ Public Class Laser
     End Sub
 
     Private Sub filltree()
-        GEVisitHistory.Nodes.Clear()
+        TreatmentHistory.Nodes.Clear()
         Dim node As TreeNode
         Dim row As DataRow
         For Each row In DS.ALasertrate
             ' Column 2 holds the entry date and column 0 the key kept in Tag for Rows.Find.
             node = New TreeNode(Format(row.Item(2), "D"))
             node.Tag = row.Item(0)
-            GEVisitHistory.Nodes.Add(node)
+            TreatmentHistory.Nodes.Add(node)
         Next row
     End Sub
 
@@ -104,7 +104,7 @@ Public Class Laser
 
     End Sub
 
-    Private Sub GEVisitHistory_AfterSelect(ByVal sender As Object, ByVal e As System.Windows.Forms.TreeViewEventArgs) Handles GEVisitHistory.AfterSelect
+    Private Sub GEVisitHistory_AfterSelect(ByVal sender As Object, ByVal e As System.Windows.Forms.TreeViewEventArgs) Handles TreatmentHistory.AfterSelect
 
         ' RN is the key of the chosen entry; EditEntry and the delete handler find their row
         ' through it.
@@ -131,7 +131,7 @@ Public Class Laser
         ' The button caption is also the mode flag: "Update" makes the next click edit row RN,
         ' "Save" inserts a new row.
         Button3.Text = "Update"
-        Label8.Text = GEVisitHistory.SelectedNode.Text
+        Label8.Text = TreatmentHistory.SelectedNode.Text
 
 
     End Sub
@@ -263,15 +263,15 @@ Public Class Laser
     ''' A right-click also selects the node under the cursor, which fires AfterSelect and sets RN
     ''' before the menu opens, so Delete Entry acts on the clicked entry.
     ''' </summary>
-    Private Sub GEVisitHistory_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles GEVisitHistory.MouseDown
+    Private Sub GEVisitHistory_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles TreatmentHistory.MouseDown
         If e.Button = Windows.Forms.MouseButtons.Right Then
-            Dim clickedNode As TreeNode = GEVisitHistory.GetNodeAt(e.X, e.Y)
+            Dim clickedNode As TreeNode = TreatmentHistory.GetNodeAt(e.X, e.Y)
 
-            GEVisitHistory.SelectedNode = clickedNode
+            TreatmentHistory.SelectedNode = clickedNode
             If clickedNode Is Nothing Then
                 Exit Sub
             Else
-                POP.Show(GEVisitHistory, New Point(e.X, e.Y))
+                POP.Show(TreatmentHistory, New Point(e.X, e.Y))
             End If
 
         End If

@@ -84,7 +84,7 @@ Public Class JobTests
         Assert.Equal("120", Sql("SELECT NBurns FROM ALasertrate WHERE AdmitID = @p0 AND Vision = '6/9'", 301))
         Assert.Equal({"", "Save"}, {f.visiontxt.Text, f.Button3.Text})
 
-        f.GEVisitHistory.SelectedNode = f.GEVisitHistory.Nodes(0)
+        f.TreatmentHistory.SelectedNode = f.TreatmentHistory.Nodes(0)
         Assert.Equal({"6/9", "150", "Update"}, {f.visiontxt.Text, f.Powertxt.Text, f.Button3.Text})
         f.Powertxt.Text = "180"
         Assert.Equal({"Record Updated"}, Answering(Ok, Sub() f.Button3.PerformClick()))
@@ -94,10 +94,10 @@ Public Class JobTests
         f.Button2.PerformClick()
         Assert.Equal({"", "Save"}, {f.Powertxt.Text, f.Button3.Text})
 
-        f.GEVisitHistory.SelectedNode = f.GEVisitHistory.Nodes(0)
+        f.TreatmentHistory.SelectedNode = f.TreatmentHistory.Nodes(0)
         Answering(DialogResult.Yes, Sub() f.DeleteEntryToolStripMenuItem.PerformClick())
         Assert.Equal(0, Sql("SELECT COUNT(*) FROM ALasertrate WHERE AdmitID = @p0", 301))
-        Assert.Equal(0, f.GEVisitHistory.Nodes.Count)
+        Assert.Equal(0, f.TreatmentHistory.Nodes.Count)
         f.Close()
     End Sub
 

@@ -70,13 +70,13 @@ Public Class RuleTests
         glob.od = 901
         Dim f As New Laser
         f.Show()
-        f.GEVisitHistory.SelectedNode = f.GEVisitHistory.Nodes(0)
+        f.TreatmentHistory.SelectedNode = f.TreatmentHistory.Nodes(0)
         Assert.Equal("Left Eye", f.Eyecmb.Text)
         Sql("UPDATE ALasertrate SET Vision = '6/12' WHERE AdmitID = @p0", 901)
         f.Powertxt.Text = "180"
         Assert.Contains("Concurrency", Answering(DialogResult.OK, Sub() f.Button3.PerformClick()).Single())
         Assert.Equal("150", Sql("SELECT Power FROM ALasertrate WHERE AdmitID = @p0", 901))
-        f.GEVisitHistory.SelectedNode = f.GEVisitHistory.Nodes(0)
+        f.TreatmentHistory.SelectedNode = f.TreatmentHistory.Nodes(0)
         Assert.Equal("150", f.Powertxt.Text)
 
         f.DateTimePicker1.Value = New Date(2080, 1, 1)
@@ -86,7 +86,7 @@ Public Class RuleTests
         f.Powertxt.Text = "120"
         Assert.Contains("SmallDateTime overflow", Answering(DialogResult.OK, Sub() f.Button3.PerformClick()).Single())
         Assert.Equal({"6/6", "Save"}, {f.visiontxt.Text, f.Button3.Text})
-        Assert.Equal(1, f.GEVisitHistory.Nodes.Count)
+        Assert.Equal(1, f.TreatmentHistory.Nodes.Count)
         Assert.Equal(1, Sql("SELECT COUNT(*) FROM ALasertrate WHERE AdmitID = @p0", 901))
         f.Close()
     End Sub
