@@ -70,8 +70,8 @@ Partial Class Laser
         Me.Label17 = New System.Windows.Forms.Label
         Me.BindingSource5 = New System.Windows.Forms.BindingSource(Me.components)
         Me.APviewTableAdapter = New VeldaBex.OPDDataSetTableAdapters.APviewTableAdapter
-        Me.areacmb = New System.Windows.Forms.TextBox
-        Me.Techniquecmb = New System.Windows.Forms.TextBox
+        Me.areatxt = New System.Windows.Forms.TextBox
+        Me.Techniquetxt = New System.Windows.Forms.TextBox
         Me.POP.SuspendLayout()
         Me.PanelTop.SuspendLayout()
         Me.PanelBottom.SuspendLayout()
@@ -587,21 +587,21 @@ Partial Class Laser
         '
         Me.APviewTableAdapter.ClearBeforeFill = True
         '
-        'areacmb
+        'areatxt
         '
-        Me.areacmb.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.areacmb.Location = New System.Drawing.Point(118, 409)
-        Me.areacmb.Name = "areacmb"
-        Me.areacmb.Size = New System.Drawing.Size(157, 22)
-        Me.areacmb.TabIndex = 4
+        Me.areatxt.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.areatxt.Location = New System.Drawing.Point(118, 409)
+        Me.areatxt.Name = "areatxt"
+        Me.areatxt.Size = New System.Drawing.Size(157, 22)
+        Me.areatxt.TabIndex = 4
         '
-        'Techniquecmb
+        'Techniquetxt
         '
-        Me.Techniquecmb.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Techniquecmb.Location = New System.Drawing.Point(371, 406)
-        Me.Techniquecmb.Name = "Techniquecmb"
-        Me.Techniquecmb.Size = New System.Drawing.Size(157, 22)
-        Me.Techniquecmb.TabIndex = 8
+        Me.Techniquetxt.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Techniquetxt.Location = New System.Drawing.Point(371, 406)
+        Me.Techniquetxt.Name = "Techniquetxt"
+        Me.Techniquetxt.Size = New System.Drawing.Size(157, 22)
+        Me.Techniquetxt.TabIndex = 8
         '
         'Laser
         '
@@ -623,12 +623,12 @@ Partial Class Laser
         Me.Controls.Add(Me.sittingtxt)
         Me.Controls.Add(Me.Spotsize)
         Me.Controls.Add(Me.Label16)
-        Me.Controls.Add(Me.Techniquecmb)
+        Me.Controls.Add(Me.Techniquetxt)
         Me.Controls.Add(Me.Exptime)
         Me.Controls.Add(Me.Label15)
         Me.Controls.Add(Me.Label13)
         Me.Controls.Add(Me.Label14)
-        Me.Controls.Add(Me.areacmb)
+        Me.Controls.Add(Me.areatxt)
         Me.Controls.Add(Me.Label11)
         Me.Controls.Add(Me.Label25)
         Me.Controls.Add(Me.Label4)
@@ -701,6 +701,6 @@ Partial Class Laser
     Friend WithEvents Label3 As System.Windows.Forms.Label
     Friend WithEvents Label5 As System.Windows.Forms.Label
     Friend WithEvents pdoc As System.Windows.Forms.Label
-    Friend WithEvents areacmb As System.Windows.Forms.TextBox
-    Friend WithEvents Techniquecmb As System.Windows.Forms.TextBox
+    Friend WithEvents areatxt As System.Windows.Forms.TextBox
+    Friend WithEvents Techniquetxt As System.Windows.Forms.TextBox
 End Class

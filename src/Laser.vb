@@ -119,12 +119,12 @@ Public Class Laser
         Eyecmb.Text = row.Item(3)
         visiontxt.Text = row.Item(4)
         sittingtxt.Text = row.Item(5)
-        areacmb.Text = row.Item(6)
+        areatxt.Text = row.Item(6)
         Noburns.Text = row.Item(7)
         Powertxt.Text = row.Item(8)
         Exptime.Text = row.Item(9)
         Spotsize.Text = row.Item(10)
-        Techniquecmb.Text = row.Item(11)
+        Techniquetxt.Text = row.Item(11)
         Remarktxt.Text = row.Item(12)
 
 
@@ -147,12 +147,12 @@ Public Class Laser
             row.Item(3) = Eyecmb.Text
             row.Item(4) = visiontxt.Text
             row.Item(5) = sittingtxt.Text
-            row.Item(6) = areacmb.Text
+            row.Item(6) = areatxt.Text
             row.Item(7) = Noburns.Text
             row.Item(8) = Powertxt.Text
             row.Item(9) = Exptime.Text
             row.Item(10) = Spotsize.Text
-            row.Item(11) = Techniquecmb.Text
+            row.Item(11) = Techniquetxt.Text
             row.Item(12) = Remarktxt.Text
 
             DS.ALasertrate.Rows.Add(row)
@@ -179,12 +179,12 @@ Public Class Laser
             row.Item(3) = Eyecmb.Text
             row.Item(4) = visiontxt.Text
             row.Item(5) = sittingtxt.Text
-            row.Item(6) = areacmb.Text
+            row.Item(6) = areatxt.Text
             row.Item(7) = Noburns.Text
             row.Item(8) = Powertxt.Text
             row.Item(9) = Exptime.Text
             row.Item(10) = Spotsize.Text
-            row.Item(11) = Techniquecmb.Text
+            row.Item(11) = Techniquetxt.Text
             row.Item(12) = Remarktxt.Text
 
             DT.Update(DS.ALasertrate)
@@ -207,12 +207,12 @@ Public Class Laser
         Eyecmb.Text = "Right Eye"
         visiontxt.Text = String.Empty
         sittingtxt.Text = String.Empty
-        areacmb.Text = String.Empty
+        areatxt.Text = String.Empty
         Noburns.Text = String.Empty
         Powertxt.Text = String.Empty
         Exptime.Text = String.Empty
         Spotsize.Text = String.Empty
-        Techniquecmb.Text = String.Empty
+        Techniquetxt.Text = String.Empty
         Remarktxt.Text = String.Empty
 
 
