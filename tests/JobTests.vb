@@ -130,7 +130,7 @@ Public Class JobTests
         Dim f As New GeneralExamination
         f.Show()
         f.Resphtxt.Text = "+2.00"
-        Assert.Equal({"User Doesnot Allowed"}, Answering(DialogResult.OK, Sub() f.Button3.PerformClick()))
+        Assert.Equal({"User Doesnot Allowed"}, Answering(Ok, Sub() f.Button3.PerformClick()))
         f.Close()
 
         SignIn({1, 0, 0})
@@ -138,7 +138,7 @@ Public Class JobTests
         f.Show()
         f.GEVisitHistory.SelectedNode = f.GEVisitHistory.Nodes(0)
         f.Resphtxt.Text = "+2.00"
-        Assert.Equal({"User Doesnot Allowed"}, Answering(DialogResult.OK, Sub() f.Button3.PerformClick()))
+        Assert.Equal({"User Doesnot Allowed"}, Answering(Ok, Sub() f.Button3.PerformClick()))
         Assert.Equal({"Delete Record, YES, continue!!", "User Doesnot Allowed"}, Answering(DialogResult.Yes, Sub() f.DeleteEntryToolStripMenuItem.PerformClick()))
         Assert.Equal("-1.00", Sql("SELECT Resph FROM GExamDB WHERE OPDID = @p0", 501))
         f.Close()
